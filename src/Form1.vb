@@ -297,16 +297,16 @@ Public Class Form1
             losses = 32848
         End If
         Results.Label23.Text = losses
-        ' Losses are split over three phases and divided by the current squared. The factor 1000
-        ' matches the scale of ztr below.
-        rtr = ((((losses * 1000) / 3) / iso) / iso)
+        ' Losses are split over three phases and divided by the rated current squared. The factor
+        ' 1000 matches the scale of ztr below.
+        rtr = ((((losses * 1000) / 3) / ino) / ino)
         Results.Label24.Text = rtr
         ' With svoltage in kV and standardrating in kVA, this gives milliohms. Example: 0.4 kV,
         ' usc 4, 630 kVA gives 1e6·0.16·4 / 63000 ≈ 10.16.
         ztr = (1000000 * My.Settings.svoltage * My.Settings.svoltage * usc) / (100 * My.Settings.standardrating)
         Results.Label25.Text = ztr
-        ' If rtr exceeds ztr, Math.Sqrt returns NaN, and storing NaN into the Decimal field throws
-        ' OverflowException.
+        ' rtr stays below ztr for every rating in the tables, as their losses in percent of the rating
+        ' are below usc.
         xtr = Math.Sqrt((ztr * ztr) - (rtr * rtr))
         Results.Label26.Text = xtr
         ' Each report line is a caption label followed by its value label. Label5 is paired with
